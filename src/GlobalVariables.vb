@@ -3,5 +3,5 @@ Public Class GlobalVariables
     ''' <summary>
     ''' Set once when the class is first used and never refreshed afterward.
     ''' </summary>
-    Public Shared TotalPhysicalMemory As Integer = My.Computer.Info.TotalPhysicalMemory
+    Public Shared TotalPhysicalMemory As ULong = My.Computer.Info.TotalPhysicalMemory
 End Class

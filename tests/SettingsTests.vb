@@ -27,6 +27,18 @@ Public Class SettingsTests
         f.btnOK.Text = "OK"
     End Sub
 
+    ' The values that Fill sets, as a window shows them after loading them from the key.
+    Private Shared Sub AssertShowsTheFilledValues(f As frmSettings, nic As String)
+        Assert.Equal("GUARDIAN", f.cboMode.Text)
+        Assert.Equal(IO.Directory.GetLogicalDrives()(0), f.cboHDD.Text)
+        Assert.Equal(nic, f.cboNIC.Text)
+        Assert.Equal("https", f.cboAPIProtocol.Text)
+        Assert.Equal("node.example", f.txtAPI_Hostname.Text)
+        Assert.Equal(42D, f.numID_NODE.Value)
+        Assert.Equal("key-1", f.txtAPI_KEY.Text)
+        Assert.Equal("auth-1", f.txtAPI_AUTH.Text)
+    End Sub
+
     Private Shared Function Bytes(icon As Drawing.Icon) As Byte()
         Dim stream As New IO.MemoryStream
         icon.Save(stream)
@@ -48,7 +60,7 @@ Public Class SettingsTests
         Dim adapters = New PerformanceCounterCategory("Network Interface").GetInstanceNames().Where(Function(n) Not n.Contains("local")).ToArray()
         Dim drives = IO.Directory.GetLogicalDrives()
         Using key = Registry.CurrentUser.CreateSubKey(KeyPath)
-            key.SetValue("MODE", "VALIDATOR")
+            key.SetValue("MODE", "GUARDIAN")
             key.SetValue("SYS_HDD1", drives(0))
             key.SetValue("SYS_NET1", adapters(0))
             key.SetValue("API_PROTOCOL", "https")
@@ -62,15 +74,8 @@ Public Class SettingsTests
         Using f = Opened()
             Assert.Equal(adapters, f.cboNIC.Items.Cast(Of String)())
             Assert.Equal(drives, f.cboHDD.Items.Cast(Of String)())
-            Assert.Equal("VALIDATOR", f.cboMode.Text)
-            Assert.Equal(drives(0), f.cboHDD.Text)
-            Assert.Equal(adapters(0), f.cboNIC.Text)
-            Assert.Equal("https", f.cboAPIProtocol.Text)
-            Assert.Equal("node.example", f.txtAPI_Hostname.Text)
-            Assert.Equal(42D, f.numID_NODE.Value)
-            Assert.Equal("key-1", f.txtAPI_KEY.Text)
-            Assert.Equal("auth-1", f.txtAPI_AUTH.Text)
-            f.cboMode.SelectedItem = "GUARDIAN"
+            AssertShowsTheFilledValues(f, adapters(0))
+            f.cboMode.SelectedItem = "VALIDATOR"
             Assert.Equal("http://localhost:26888/rpc", f.txtJSON_API.Text)
             f.cboMode.SelectedItem = "EDGE | ELITE"
             Assert.Equal("http://localhost:27888/rpc", f.txtJSON_API.Text)
@@ -168,14 +173,7 @@ Public Class SettingsTests
             nic = f.cboNIC.Text
         End Using
         Using f = Opened()
-            Assert.Equal("GUARDIAN", f.cboMode.Text)
-            Assert.Equal(IO.Directory.GetLogicalDrives()(0), f.cboHDD.Text)
-            Assert.Equal(nic, f.cboNIC.Text)
-            Assert.Equal("https", f.cboAPIProtocol.Text)
-            Assert.Equal("node.example", f.txtAPI_Hostname.Text)
-            Assert.Equal(42D, f.numID_NODE.Value)
-            Assert.Equal("key-1", f.txtAPI_KEY.Text)
-            Assert.Equal("auth-1", f.txtAPI_AUTH.Text)
+            AssertShowsTheFilledValues(f, nic)
             Assert.Equal("http://localhost:16888/rpc", f.txtJSON_API.Text)
         End Using
     End Sub

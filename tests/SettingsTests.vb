@@ -27,6 +27,15 @@ Public Class SettingsTests
         f.btnOK.Text = "OK"
     End Sub
 
+    ' Saves a filled window and gives the adapter that it chose.
+    Private Shared Function SaveFilledWindow() As String
+        Using f = Opened()
+            Fill(f)
+            f.btnOK.PerformClick()
+            Return f.cboNIC.Text
+        End Using
+    End Function
+
     ' The values that Fill sets, as a window shows them after loading them from the key.
     Private Shared Sub AssertShowsTheFilledValues(f As frmSettings, nic As String)
         Assert.Equal("GUARDIAN", f.cboMode.Text)
@@ -123,12 +132,7 @@ Public Class SettingsTests
 
     <Fact>
     Sub Save_WritesEveryValueToTheKey()
-        Dim nic As String
-        Using f = Opened()
-            Fill(f)
-            f.btnOK.PerformClick()
-            nic = f.cboNIC.Text
-        End Using
+        Dim nic = SaveFilledWindow()
         Using key = Registry.CurrentUser.OpenSubKey(KeyPath)
             Assert.Equal("GUARDIAN", key.GetValue("MODE"))
             Assert.Equal(IO.Directory.GetLogicalDrives()(0), key.GetValue("SYS_HDD1"))
@@ -166,12 +170,7 @@ Public Class SettingsTests
 
     <Fact>
     Sub Restart_TheNewWindowShowsWhatWasSaved()
-        Dim nic As String
-        Using f = Opened()
-            Fill(f)
-            f.btnOK.PerformClick()
-            nic = f.cboNIC.Text
-        End Using
+        Dim nic = SaveFilledWindow()
         Using f = Opened()
             AssertShowsTheFilledValues(f, nic)
             Assert.Equal("http://localhost:16888/rpc", f.txtJSON_API.Text)

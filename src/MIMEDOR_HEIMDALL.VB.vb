@@ -64,6 +64,7 @@ Public Class frmSettings
             txtAPI_AUTH.Text = key.GetValue("API_AUTH", "")
             API_JSONRPC_GN = key.GetValue("API_JSONRPC_GN", "http://localhost:16888/rpc")
             API_JSONRPC_EN = key.GetValue("API_JSONRPC_EN", "http://localhost:17888/rpc")
+            key.Close()
         Catch ex As Exception
 
         End Try
@@ -107,6 +108,7 @@ Public Class frmSettings
             ' earlier.
             key.SetValue("API_JSONRPC_GN", "http://localhost:16888/rpc")
             key.SetValue("API_JSONRPC_EN", "http://localhost:17888/rpc")
+            key.Close()
 
             If btnOK.Text.Length > 2 Then
                 Application.Restart()

@@ -176,4 +176,10 @@ Public Class SettingsTests
             Assert.Equal("http://localhost:16888/rpc", f.txtJSON_API.Text)
         End Using
     End Sub
+
+    <Fact>
+    Sub GlobalVariables_ReadWithoutThrowingOnAMachineWithMoreThan2GB()
+        Assert.Null(GlobalVariables.NodeName)
+        Assert.Equal(New Devices.ComputerInfo().TotalPhysicalMemory, GlobalVariables.TotalPhysicalMemory)
+    End Sub
 End Class

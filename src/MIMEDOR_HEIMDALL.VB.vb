@@ -27,22 +27,22 @@ Public Class frmSettings
     ''' </summary>
     Private Sub FrmSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim c As New PerformanceCounterCategory("Network Interface")
-            For Each i As String In c.GetInstanceNames
-                Console.WriteLine(i)
+            Dim category As New PerformanceCounterCategory("Network Interface")
+            For Each adapter As String In category.GetInstanceNames
+                Console.WriteLine(adapter)
                 ' Adapters whose name contains "local" (case-sensitive) are left out of the list.
-                If i.Contains("local") Then
+                If adapter.Contains("local") Then
                 Else
-                    cboNIC.Items.Add(i)
+                    cboNIC.Items.Add(adapter)
                     ' This leaves the last listed adapter shown until the stored SYS_NET1 value
                     ' replaces it.
-                    cboNIC.Text = i
+                    cboNIC.Text = adapter
                 End If
             Next
 
 
-            For Each L_Drive As String In ListHDDs()
-                cboHDD.Items.Add(L_Drive)
+            For Each drive As String In ListHDDs()
+                cboHDD.Items.Add(drive)
 
             Next
             Dim key As Microsoft.Win32.RegistryKey

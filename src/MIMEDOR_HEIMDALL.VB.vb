@@ -18,7 +18,7 @@ Public Class frmSettings
     Public Function ListHDDs() As String()
         Return System.IO.Directory.GetLogicalDrives
     End Function
-    Private Sub SaveAndRestart()
+    Private Sub AskToSaveAndRestart()
         btnOK.Text = "Save and Restart"
     End Sub
     ''' <summary>
@@ -52,7 +52,7 @@ Public Class frmSettings
             cboMode.Text = key.GetValue("MODE", "EDGE | ELITE")
             MODE = key.GetValue("MODE", "EDGE | ELITE")
 
-            If MODE = "-----" Then SaveAndRestart()
+            If MODE = "-----" Then AskToSaveAndRestart()
 
             cboMode.Text = MODE
             cboHDD.Text = key.GetValue("SYS_HDD1", "C:\")
@@ -117,7 +117,7 @@ Public Class frmSettings
 
     End Sub
 
-    Private Sub SaveAndRestart(sender As Object, e As EventArgs) Handles cboHDD.SelectedIndexChanged, cboNIC.SelectedIndexChanged
+    Private Sub AskToSaveAndRestart(sender As Object, e As EventArgs) Handles cboHDD.SelectedIndexChanged, cboNIC.SelectedIndexChanged
         btnOK.Text = "Save and Restart"
     End Sub
 
